@@ -95,8 +95,9 @@ Public Class addonX
             If bI.Text.StartsWith("compile") Then
                 Dim wordsC() As String = bI.Text.Split(New Char() {" "c})
                 ' Splitting and rejoining on a space rebuilds the same text, so this only drops
-                ' the first eight characters: "compile police2" gives "police2".
-                Dim wordC As String = String.Join(" ", wordsC).Substring(8)
+                ' the first eight characters: "compile police2" gives "police2", and "compile"
+                ' alone gives an empty name.
+                Dim wordC As String = Mid(String.Join(" ", wordsC), 9)
                 If IO.Directory.Exists(str & "Vehicles\" & wordC) Then
                     MsgBox("That folder already exists!",, Me.Text)
                 Else
@@ -120,16 +121,15 @@ Public Class addonX
                         If IO.File.Exists(file) Then
                             k = IO.Path.GetFileName(file)
                             vehicleFilePack = IO.Path.Combine(vehicleSt, k)
-                            ' Copy does not overwrite here, so two entries with the same file name
-                            ' make the second one throw.
-                            IO.File.Copy(file, vehicleFilePack)
+                            ' Of two entries with the same file name, the later one is kept.
+                            IO.File.Copy(file, vehicleFilePack, True)
                         End If
                     Next
                     For Each file In bP.Lines
                         If IO.File.Exists(file) Then
                             k = IO.Path.GetFileName(file)
                             vehicleFilePack = IO.Path.Combine(vehicleMeta, k)
-                            IO.File.Copy(file, vehicleFilePack)
+                            IO.File.Copy(file, vehicleFilePack, True)
                         End If
                     Next
                     bI.Text = Nothing
@@ -138,9 +138,12 @@ Public Class addonX
                 End If
             ElseIf bI.Text.StartsWith("delete") Then
                 Dim wordsD() As String = bI.Text.Split(New Char() {" "c})
-                ' Drops the seven characters of "delete ".
-                Dim wordD As String = String.Join(" ", wordsD).Substring(7)
-                If IO.Directory.Exists(str & "Vehicles\" & wordD) Then
+                ' Drops the seven characters of "delete "; "delete" alone gives an empty name.
+                Dim wordD As String = Mid(String.Join(" ", wordsD), 8)
+                ' Only a folder inside Vehicles is deleted, never Vehicles itself or a folder above it.
+                Dim vehiclesFolder As String = IO.Path.GetFullPath(str & "Vehicles\")
+                If IO.Directory.Exists(str & "Vehicles\" & wordD) AndAlso
+                        IO.Path.GetFullPath(str & "Vehicles\" & wordD).TrimEnd(IO.Path.DirectorySeparatorChar).StartsWith(vehiclesFolder) Then
                     ' Removes the folder and all its contents without asking first.
                     My.Computer.FileSystem.DeleteDirectory(str & "Vehicles\" & wordD, FileIO.DeleteDirectoryOption.DeleteAllContents)
                     MsgBox("Directory """ & str & "Vehicles\" & wordD & """ deleted.")
