@@ -3,7 +3,7 @@ Public Class addonX
     ''' Working directory plus a trailing backslash, read once when the form is created; every
     ''' Vehicles path starts here.
     ''' </summary>
-    Dim str As String = Environment.CurrentDirectory.ToString() & "\"
+    Dim workingFolder As String = Environment.CurrentDirectory.ToString() & "\"
     Private Sub bO_TextChanged(sender As Object, e As EventArgs) Handles bO.TextChanged
 
     End Sub
@@ -12,25 +12,25 @@ Public Class addonX
     ''' Keeps one path per line with no blank first line, because compile reads each entry back
     ''' through Lines.
     ''' </summary>
-    Private Sub oaut(ByVal o As String)
+    Private Sub AppendModelPath(ByVal path As String)
 
         With bO
             If (Me.bO.Lines.Count < 1) Then
-                .AppendText(o)
+                .AppendText(path)
             ElseIf (Me.bO.Lines.Count > 0) Then
                 .Text += vbCrLf
-                .AppendText(o)
+                .AppendText(path)
             End If
         End With
     End Sub
-    Private Sub oaut1(ByVal o As String)
+    Private Sub AppendMetaPath(ByVal path As String)
 
         With bP
             If (Me.bP.Lines.Count < 1) Then
-                .AppendText(o)
+                .AppendText(path)
             ElseIf (Me.bP.Lines.Count > 0) Then
                 .Text += vbCrLf
-                .AppendText(o)
+                .AppendText(path)
             End If
         End With
     End Sub
@@ -45,7 +45,7 @@ Public Class addonX
         ' FileDrop data is an array of full paths, and dropped folders are included too.
         myFiles = e.Data.GetData(DataFormats.FileDrop)
         For Each file In myFiles
-            oaut(file)
+            AppendModelPath(file)
         Next
     End Sub
 
@@ -65,15 +65,15 @@ Public Class addonX
         formCheck.Show()
         Dim myFiles() As String
         myFiles = e.Data.GetData(DataFormats.FileDrop)
-        For Each folder In myFiles
-            oaut1(folder)
+        For Each file In myFiles
+            AppendMetaPath(file)
         Next
     End Sub
 
     Private Sub addonX_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If Not IO.Directory.Exists(str & "Vehicles") Then
+        If Not IO.Directory.Exists(workingFolder & "Vehicles") Then
             If MsgBox("No ""Vehicles"" folder was found, would you like to create one?", MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
-                IO.Directory.CreateDirectory(str & "Vehicles")
+                IO.Directory.CreateDirectory(workingFolder & "Vehicles")
             Else
                 ' Commands cannot be typed until the create label is clicked.
                 bI.ReadOnly = True
@@ -97,20 +97,20 @@ Public Class addonX
                 ' Splitting and rejoining on a space rebuilds the same text, so this only drops
                 ' the first eight characters: "compile police2" gives "police2", and "compile"
                 ' alone gives an empty name.
-                Dim wordC As String = Mid(String.Join(" ", wordsC), 9)
-                If IO.Directory.Exists(str & "Vehicles\" & wordC) Then
+                Dim folderName As String = Mid(String.Join(" ", wordsC), 9)
+                If IO.Directory.Exists(workingFolder & "Vehicles\" & folderName) Then
                     MsgBox("That folder already exists!",, Me.Text)
                 Else
-                    Dim vehicleName As String = str & "Vehicles\" & wordC
+                    Dim vehicleFolder As String = workingFolder & "Vehicles\" & folderName
                     ' Meta files go beside the manifest, while models and textures go into stream.
-                    Dim vehicleMeta As String = str & "Vehicles\" & wordC & "\"
-                    Dim vehicleRes As String = vehicleName & "\__resource.lua"
-                    Dim vehicleSt As String = vehicleName & "\stream\"
+                    Dim vehicleMeta As String = workingFolder & "Vehicles\" & folderName & "\"
+                    Dim vehicleRes As String = vehicleFolder & "\__resource.lua"
+                    Dim vehicleStream As String = vehicleFolder & "\stream\"
                     Dim vehicleFilePack As String
                     Dim k As String
-                    IO.Directory.CreateDirectory(vehicleName)
+                    IO.Directory.CreateDirectory(vehicleFolder)
                     Threading.Thread.Sleep(100)
-                    IO.Directory.CreateDirectory(vehicleSt)
+                    IO.Directory.CreateDirectory(vehicleStream)
                     ' File.Create returns an open stream; disposing it lets AppendAllText open the
                     ' file.
                     IO.File.Create(vehicleRes).Dispose()
@@ -120,7 +120,7 @@ Public Class addonX
                         ' skipped.
                         If IO.File.Exists(file) Then
                             k = IO.Path.GetFileName(file)
-                            vehicleFilePack = IO.Path.Combine(vehicleSt, k)
+                            vehicleFilePack = IO.Path.Combine(vehicleStream, k)
                             ' Of two entries with the same file name, the later one is kept.
                             IO.File.Copy(file, vehicleFilePack, True)
                         End If
@@ -139,14 +139,14 @@ Public Class addonX
             ElseIf bI.Text.StartsWith("delete") Then
                 Dim wordsD() As String = bI.Text.Split(New Char() {" "c})
                 ' Drops the seven characters of "delete "; "delete" alone gives an empty name.
-                Dim wordD As String = Mid(String.Join(" ", wordsD), 8)
+                Dim folderName As String = Mid(String.Join(" ", wordsD), 8)
                 ' Only a folder inside Vehicles is deleted, never Vehicles itself or a folder above it.
-                Dim vehiclesFolder As String = IO.Path.GetFullPath(str & "Vehicles\")
-                If IO.Directory.Exists(str & "Vehicles\" & wordD) AndAlso
-                        IO.Path.GetFullPath(str & "Vehicles\" & wordD).TrimEnd(IO.Path.DirectorySeparatorChar).StartsWith(vehiclesFolder) Then
+                Dim vehiclesFolder As String = IO.Path.GetFullPath(workingFolder & "Vehicles\")
+                If IO.Directory.Exists(workingFolder & "Vehicles\" & folderName) AndAlso
+                        IO.Path.GetFullPath(workingFolder & "Vehicles\" & folderName).TrimEnd(IO.Path.DirectorySeparatorChar).StartsWith(vehiclesFolder) Then
                     ' Removes the folder and all its contents without asking first.
-                    My.Computer.FileSystem.DeleteDirectory(str & "Vehicles\" & wordD, FileIO.DeleteDirectoryOption.DeleteAllContents)
-                    MsgBox("Directory """ & str & "Vehicles\" & wordD & """ deleted.")
+                    My.Computer.FileSystem.DeleteDirectory(workingFolder & "Vehicles\" & folderName, FileIO.DeleteDirectoryOption.DeleteAllContents)
+                    MsgBox("Directory """ & workingFolder & "Vehicles\" & folderName & """ deleted.")
                 Else
                     MsgBox("That folder doesn't exist!",, Me.Text)
                 End If
@@ -163,7 +163,7 @@ Public Class addonX
     End Sub
 
     Private Sub bCreateVehicles_Click(sender As Object, e As EventArgs) Handles bCreateVehicles.Click
-        IO.Directory.CreateDirectory(str & "Vehicles")
+        IO.Directory.CreateDirectory(workingFolder & "Vehicles")
         MsgBox("Folder ""Vehicles"" created.",, Me.Text)
         bCreateVehicles.Visible = False
         bI.ReadOnly = False
