@@ -3,7 +3,7 @@ Public Class addonX
     ''' Working directory plus a trailing backslash, read once when the form is created; every
     ''' Vehicles path starts here.
     ''' </summary>
-    Dim workingFolder As String = Environment.CurrentDirectory.ToString() & "\"
+    Dim workingFolder As String = Environment.CurrentDirectory & "\"
     Private Sub bO_TextChanged(sender As Object, e As EventArgs) Handles bO.TextChanged
 
     End Sub
@@ -89,15 +89,13 @@ Public Class addonX
     End Sub
 
     Private Sub bI_KeyDown(sender As Object, e As KeyEventArgs) Handles bI.KeyDown
-        ' Key value 13 is Enter, and an empty box does nothing.
-        If e.KeyValue = 13 And bI.Text <> Nothing Then
+        ' An empty box does nothing.
+        If e.KeyValue = Keys.Enter And bI.Text <> Nothing Then
             e.SuppressKeyPress = True 'SHOULD PREVENT A BEEP
             If bI.Text.StartsWith("compile") Then
-                Dim wordsC() As String = bI.Text.Split(New Char() {" "c})
-                ' Splitting and rejoining on a space rebuilds the same text, so this only drops
-                ' the first eight characters: "compile police2" gives "police2", and "compile"
-                ' alone gives an empty name.
-                Dim folderName As String = Mid(String.Join(" ", wordsC), 9)
+                ' Drops the eight characters of "compile ": "compile police2" gives "police2", and
+                ' "compile" alone gives an empty name.
+                Dim folderName As String = Mid(bI.Text, 9)
                 If IO.Directory.Exists(workingFolder & "Vehicles\" & folderName) Then
                     MsgBox("That folder already exists!",, Me.Text)
                 Else
@@ -106,8 +104,6 @@ Public Class addonX
                     Dim vehicleMeta As String = workingFolder & "Vehicles\" & folderName & "\"
                     Dim vehicleRes As String = vehicleFolder & "\__resource.lua"
                     Dim vehicleStream As String = vehicleFolder & "\stream\"
-                    Dim vehicleFilePack As String
-                    Dim k As String
                     IO.Directory.CreateDirectory(vehicleFolder)
                     Threading.Thread.Sleep(100)
                     IO.Directory.CreateDirectory(vehicleStream)
@@ -119,17 +115,13 @@ Public Class addonX
                         ' Blank lines, folders and edited text that no longer name a file are
                         ' skipped.
                         If IO.File.Exists(file) Then
-                            k = IO.Path.GetFileName(file)
-                            vehicleFilePack = IO.Path.Combine(vehicleStream, k)
                             ' Of two entries with the same file name, the later one is kept.
-                            IO.File.Copy(file, vehicleFilePack, True)
+                            IO.File.Copy(file, IO.Path.Combine(vehicleStream, IO.Path.GetFileName(file)), True)
                         End If
                     Next
                     For Each file In bP.Lines
                         If IO.File.Exists(file) Then
-                            k = IO.Path.GetFileName(file)
-                            vehicleFilePack = IO.Path.Combine(vehicleMeta, k)
-                            IO.File.Copy(file, vehicleFilePack, True)
+                            IO.File.Copy(file, IO.Path.Combine(vehicleMeta, IO.Path.GetFileName(file)), True)
                         End If
                     Next
                     bI.Text = Nothing
@@ -137,9 +129,8 @@ Public Class addonX
                     bP.Text = Nothing
                 End If
             ElseIf bI.Text.StartsWith("delete") Then
-                Dim wordsD() As String = bI.Text.Split(New Char() {" "c})
                 ' Drops the seven characters of "delete "; "delete" alone gives an empty name.
-                Dim folderName As String = Mid(String.Join(" ", wordsD), 8)
+                Dim folderName As String = Mid(bI.Text, 8)
                 ' Only a folder inside Vehicles is deleted, never Vehicles itself or a folder above it.
                 Dim vehiclesFolder As String = IO.Path.GetFullPath(workingFolder & "Vehicles\")
                 If IO.Directory.Exists(workingFolder & "Vehicles\" & folderName) AndAlso
