@@ -23,9 +23,9 @@ Partial Class addonX
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.bText = New System.Windows.Forms.TextBox()
-        Me.bO = New System.Windows.Forms.TextBox()
-        Me.bP = New System.Windows.Forms.TextBox()
-        Me.bI = New System.Windows.Forms.TextBox()
+        Me.bModels = New System.Windows.Forms.TextBox()
+        Me.bMeta = New System.Windows.Forms.TextBox()
+        Me.bCommand = New System.Windows.Forms.TextBox()
         Me.lblVehicle = New System.Windows.Forms.Label()
         Me.lblMeta = New System.Windows.Forms.Label()
         Me.lblWatermark = New System.Windows.Forms.Label()
@@ -49,50 +49,50 @@ Partial Class addonX
     "el."
         Me.bText.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'bO
+        'bModels
         '
-        Me.bO.AllowDrop = True
-        Me.bO.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.bModels.AllowDrop = True
+        Me.bModels.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.bO.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer))
-        Me.bO.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.bO.Font = New System.Drawing.Font("Microsoft New Tai Lue", 8.0!)
-        Me.bO.ForeColor = System.Drawing.Color.DodgerBlue
-        Me.bO.Location = New System.Drawing.Point(0, 38)
-        Me.bO.Multiline = True
-        Me.bO.Name = "bO"
-        Me.bO.Size = New System.Drawing.Size(434, 149)
-        Me.bO.TabIndex = 5
+        Me.bModels.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer))
+        Me.bModels.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.bModels.Font = New System.Drawing.Font("Microsoft New Tai Lue", 8.0!)
+        Me.bModels.ForeColor = System.Drawing.Color.DodgerBlue
+        Me.bModels.Location = New System.Drawing.Point(0, 38)
+        Me.bModels.Multiline = True
+        Me.bModels.Name = "bModels"
+        Me.bModels.Size = New System.Drawing.Size(434, 149)
+        Me.bModels.TabIndex = 5
         '
-        'bP
+        'bMeta
         '
-        Me.bP.AllowDrop = True
-        Me.bP.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.bMeta.AllowDrop = True
+        Me.bMeta.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.bP.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer))
-        Me.bP.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.bP.Font = New System.Drawing.Font("Microsoft New Tai Lue", 8.0!)
-        Me.bP.ForeColor = System.Drawing.Color.DodgerBlue
-        Me.bP.Location = New System.Drawing.Point(433, 38)
-        Me.bP.Multiline = True
-        Me.bP.Name = "bP"
-        Me.bP.Size = New System.Drawing.Size(436, 149)
-        Me.bP.TabIndex = 6
+        Me.bMeta.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer))
+        Me.bMeta.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.bMeta.Font = New System.Drawing.Font("Microsoft New Tai Lue", 8.0!)
+        Me.bMeta.ForeColor = System.Drawing.Color.DodgerBlue
+        Me.bMeta.Location = New System.Drawing.Point(433, 38)
+        Me.bMeta.Multiline = True
+        Me.bMeta.Name = "bMeta"
+        Me.bMeta.Size = New System.Drawing.Size(436, 149)
+        Me.bMeta.TabIndex = 6
         '
-        'bI
+        'bCommand
         '
-        Me.bI.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.bCommand.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.bI.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer))
-        Me.bI.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.bI.Font = New System.Drawing.Font("Microsoft New Tai Lue", 8.0!)
-        Me.bI.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.bI.Location = New System.Drawing.Point(0, 186)
-        Me.bI.Name = "bI"
-        Me.bI.Size = New System.Drawing.Size(869, 21)
-        Me.bI.TabIndex = 7
-        Me.bI.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.bCommand.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer))
+        Me.bCommand.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.bCommand.Font = New System.Drawing.Font("Microsoft New Tai Lue", 8.0!)
+        Me.bCommand.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.bCommand.Location = New System.Drawing.Point(0, 186)
+        Me.bCommand.Name = "bCommand"
+        Me.bCommand.Size = New System.Drawing.Size(869, 21)
+        Me.bCommand.TabIndex = 7
+        Me.bCommand.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'lblVehicle
         '
@@ -162,9 +162,9 @@ Partial Class addonX
         Me.Controls.Add(Me.lblWatermark)
         Me.Controls.Add(Me.lblMeta)
         Me.Controls.Add(Me.lblVehicle)
-        Me.Controls.Add(Me.bI)
-        Me.Controls.Add(Me.bP)
-        Me.Controls.Add(Me.bO)
+        Me.Controls.Add(Me.bCommand)
+        Me.Controls.Add(Me.bMeta)
+        Me.Controls.Add(Me.bModels)
         Me.Controls.Add(Me.bText)
         Me.Name = "addonX"
         Me.ShowIcon = False
@@ -175,9 +175,9 @@ Partial Class addonX
 
     End Sub
     Friend WithEvents bText As TextBox
-    Friend WithEvents bO As TextBox
-    Friend WithEvents bP As TextBox
-    Friend WithEvents bI As TextBox
+    Friend WithEvents bModels As TextBox
+    Friend WithEvents bMeta As TextBox
+    Friend WithEvents bCommand As TextBox
     Friend WithEvents lblVehicle As Label
     Friend WithEvents lblMeta As Label
     Friend WithEvents lblWatermark As Label

@@ -4,7 +4,7 @@ Public Class addonX
     ''' Vehicles path starts here.
     ''' </summary>
     Dim workingFolder As String = Environment.CurrentDirectory & "\"
-    Private Sub bO_TextChanged(sender As Object, e As EventArgs) Handles bO.TextChanged
+    Private Sub bModels_TextChanged(sender As Object, e As EventArgs) Handles bModels.TextChanged
 
     End Sub
 
@@ -14,10 +14,10 @@ Public Class addonX
     ''' </summary>
     Private Sub AppendModelPath(ByVal path As String)
 
-        With bO
-            If (Me.bO.Lines.Count < 1) Then
+        With bModels
+            If (Me.bModels.Lines.Count < 1) Then
                 .AppendText(path)
-            ElseIf (Me.bO.Lines.Count > 0) Then
+            ElseIf (Me.bModels.Lines.Count > 0) Then
                 .Text += vbCrLf
                 .AppendText(path)
             End If
@@ -25,22 +25,22 @@ Public Class addonX
     End Sub
     Private Sub AppendMetaPath(ByVal path As String)
 
-        With bP
-            If (Me.bP.Lines.Count < 1) Then
+        With bMeta
+            If (Me.bMeta.Lines.Count < 1) Then
                 .AppendText(path)
-            ElseIf (Me.bP.Lines.Count > 0) Then
+            ElseIf (Me.bMeta.Lines.Count > 0) Then
                 .Text += vbCrLf
                 .AppendText(path)
             End If
         End With
     End Sub
-    Private Sub bO_DragEnter(sender As Object, e As DragEventArgs) Handles bO.DragEnter
+    Private Sub bModels_DragEnter(sender As Object, e As DragEventArgs) Handles bModels.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub bO_DragDrop(sender As Object, e As DragEventArgs) Handles bO.DragDrop
+    Private Sub bModels_DragDrop(sender As Object, e As DragEventArgs) Handles bModels.DragDrop
         Dim myFiles() As String
         ' FileDrop data is an array of full paths, and dropped folders are included too.
         myFiles = e.Data.GetData(DataFormats.FileDrop)
@@ -49,17 +49,17 @@ Public Class addonX
         Next
     End Sub
 
-    Private Sub bP_TextChanged(sender As Object, e As EventArgs) Handles bP.TextChanged
+    Private Sub bMeta_TextChanged(sender As Object, e As EventArgs) Handles bMeta.TextChanged
 
     End Sub
 
-    Private Sub bP_DragEnter(sender As Object, e As DragEventArgs) Handles bP.DragEnter
+    Private Sub bMeta_DragEnter(sender As Object, e As DragEventArgs) Handles bMeta.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
             e.Effect = DragDropEffects.Copy
         End If
     End Sub
 
-    Private Sub bP_DragDrop(sender As Object, e As DragEventArgs) Handles bP.DragDrop
+    Private Sub bMeta_DragDrop(sender As Object, e As DragEventArgs) Handles bMeta.DragDrop
         ' The manifest editor opens on every drop here, and its OK button saves the text that
         ' compile writes.
         formCheck.Show()
@@ -76,26 +76,26 @@ Public Class addonX
                 IO.Directory.CreateDirectory(workingFolder & "Vehicles")
             Else
                 ' Commands cannot be typed until the create label is clicked.
-                bI.ReadOnly = True
+                bCommand.ReadOnly = True
                 bCreateVehicles.Visible = True
             End If
         End If
-        bI.Select()
+        bCommand.Select()
 
     End Sub
 
-    Private Sub bI_TextChanged(sender As Object, e As EventArgs) Handles bI.TextChanged
+    Private Sub bCommand_TextChanged(sender As Object, e As EventArgs) Handles bCommand.TextChanged
 
     End Sub
 
-    Private Sub bI_KeyDown(sender As Object, e As KeyEventArgs) Handles bI.KeyDown
+    Private Sub bCommand_KeyDown(sender As Object, e As KeyEventArgs) Handles bCommand.KeyDown
         ' An empty box does nothing.
-        If e.KeyValue = Keys.Enter And bI.Text <> Nothing Then
+        If e.KeyValue = Keys.Enter And bCommand.Text <> Nothing Then
             e.SuppressKeyPress = True 'SHOULD PREVENT A BEEP
-            If bI.Text.StartsWith("compile") Then
+            If bCommand.Text.StartsWith("compile") Then
                 ' Drops the eight characters of "compile ": "compile police2" gives "police2", and
                 ' "compile" alone gives an empty name.
-                Dim folderName As String = Mid(bI.Text, 9)
+                Dim folderName As String = Mid(bCommand.Text, 9)
                 If IO.Directory.Exists(workingFolder & "Vehicles\" & folderName) Then
                     MsgBox("That folder already exists!",, Me.Text)
                 Else
@@ -111,7 +111,7 @@ Public Class addonX
                     ' file.
                     IO.File.Create(vehicleRes).Dispose()
                     IO.File.AppendAllText(vehicleRes, My.Settings.ResourceFile)
-                    For Each file In bO.Lines
+                    For Each file In bModels.Lines
                         ' Blank lines, folders and edited text that no longer name a file are
                         ' skipped.
                         If IO.File.Exists(file) Then
@@ -119,18 +119,18 @@ Public Class addonX
                             IO.File.Copy(file, IO.Path.Combine(vehicleStream, IO.Path.GetFileName(file)), True)
                         End If
                     Next
-                    For Each file In bP.Lines
+                    For Each file In bMeta.Lines
                         If IO.File.Exists(file) Then
                             IO.File.Copy(file, IO.Path.Combine(vehicleMeta, IO.Path.GetFileName(file)), True)
                         End If
                     Next
-                    bI.Text = Nothing
-                    bO.Text = Nothing
-                    bP.Text = Nothing
+                    bCommand.Text = Nothing
+                    bModels.Text = Nothing
+                    bMeta.Text = Nothing
                 End If
-            ElseIf bI.Text.StartsWith("delete") Then
+            ElseIf bCommand.Text.StartsWith("delete") Then
                 ' Drops the seven characters of "delete "; "delete" alone gives an empty name.
-                Dim folderName As String = Mid(bI.Text, 8)
+                Dim folderName As String = Mid(bCommand.Text, 8)
                 ' Only a folder inside Vehicles is deleted, never Vehicles itself or a folder above it.
                 Dim vehiclesFolder As String = IO.Path.GetFullPath(workingFolder & "Vehicles\")
                 If IO.Directory.Exists(workingFolder & "Vehicles\" & folderName) AndAlso
@@ -141,14 +141,14 @@ Public Class addonX
                 Else
                     MsgBox("That folder doesn't exist!",, Me.Text)
                 End If
-                bI.Text = Nothing
-            ElseIf bI.Text = "exit" Then
+                bCommand.Text = Nothing
+            ElseIf bCommand.Text = "exit" Then
                 If MsgBox("Are you sure you want to exit " & Me.Text & "?", MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
                     Application.Exit()
                 Else
 
                 End If
-                bI.Text = Nothing
+                bCommand.Text = Nothing
             End If
         End If
     End Sub
@@ -157,6 +157,6 @@ Public Class addonX
         IO.Directory.CreateDirectory(workingFolder & "Vehicles")
         MsgBox("Folder ""Vehicles"" created.",, Me.Text)
         bCreateVehicles.Visible = False
-        bI.ReadOnly = False
+        bCommand.ReadOnly = False
     End Sub
 End Class

@@ -67,8 +67,8 @@ Public MustInherit Class FormTest
 
     ''' <summary>Types a command into the command box and presses Enter.</summary>
     Protected Shared Sub Command(main As Global.AddonX.addonX, text As String)
-        main.bI.Text = text
-        Raise(main.bI, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        main.bCommand.Text = text
+        Raise(main.bCommand, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
